@@ -37,6 +37,10 @@ Public Class Form1Tests
         Return form
     End Function
 
+    Private Shared Function Read(ByVal folder As String, ByVal ParamArray parts() As String) As String
+        Return File.ReadAllText(IO.Path.Combine(folder, IO.Path.Combine(parts)))
+    End Function
+
     ' Starts the program as its Main does; once the main form is shown, hands it to onShown and
     ' closes it, which ends the run.
     Private Shared Sub RunProgram(ByVal onShown As Action(Of Form1))
@@ -108,6 +112,84 @@ Public Class Form1Tests
                 {form.RakionSoundModToolStripMenuItem, "Replaces the sound of Rakion dying with that of a Giant Rakion dying."}}
             For Each item In texts
                 Assert.Equal(item.Value, MessageOf(CloseModal(AddressOf item.Key.PerformClick)))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Sub ApplyWritesModsForTickedBoxesAndOriginalsForTheRest()
+        Dim folder As String = NewFolder()
+        Dim form As Form1 = Opened()
+        form.TextBox1.Text = folder
+        form.CheckBox1.Checked = True
+        form.CheckBox3.Checked = True
+        form.CheckBox5.Checked = True
+        form.CheckBox6.Checked = True
+        form.CheckBox2.Checked = False
+        form.CheckBox4.Checked = False
+        form.CheckBox7.Checked = False
+        form.ComboBox1.Text = "Windowed"
+        form.ComboBox2.Text = "Leaf Icon"
+        Dim done As Form = CloseModal(AddressOf form.Button2.PerformClick)
+
+        Assert.Equal("Settings applied. Restart Redmoon for changes to take effect.", MessageOf(done))
+        Assert.True(form.IsDisposed)
+        Assert.Equal("bul00017.rle", Read(folder, "RLEs", "Bul", "bul00017.rle"))
+        Assert.Equal("obj00030o.rle", Read(folder, "RLEs", "Obj", "obj00030.rle"))
+        Assert.Equal("snd00067.rms", Read(folder, "RLEs", "SND", "snd00067.rms"))
+        Assert.Equal("snd00068.rms", Read(folder, "RLEs", "SND", "snd00068.rms"))
+        Assert.Equal("snd00136o.rms", Read(folder, "RLEs", "SND", "snd00136.rms"))
+        Assert.Equal("Item01.rmi", Read(folder, "DATAs", "Info", "Item01.rmi"))
+        Assert.Equal("snd00288o.rms", Read(folder, "RLEs", "SND", "snd00288.rms"))
+        Dim music() As String = Directory.GetFiles(IO.Path.Combine(folder, "RLEs", "Mid"))
+        Assert.Equal(48, music.Length)
+        For Each target As String In music
+            Assert.Equal(IO.Path.GetFileName(target), File.ReadAllText(target))
+        Next
+        Assert.Equal("Main.Window.dll", Read(folder, "Main.dll"))
+        Assert.Equal("heroleaf.rle", Read(folder, "RLEs", "Int", "int00072.rle"))
+    End Sub
+
+    <Fact>
+    Sub ApplyWithPlaceholdersLeavesMainDllAndTheHeroIconAlone()
+        Dim folder As String = NewFolder()
+        Dim form As Form1 = Opened()
+        form.TextBox1.Text = folder
+        form.CheckBox6.Checked = False
+        form.ComboBox1.SelectedIndex = 0
+        form.ComboBox2.SelectedIndex = 0
+        CloseModal(AddressOf form.Button2.PerformClick)
+
+        Assert.Equal("Rm018o.MID", Read(folder, "RLEs", "Mid", "Rm018.MID"))
+        Assert.False(File.Exists(IO.Path.Combine(folder, "Main.dll")))
+        Assert.False(File.Exists(IO.Path.Combine(folder, "RLEs", "Int", "int00072.rle")))
+    End Sub
+
+    <Fact>
+    Sub SaveToDiskReplacesTheWholeFileAndSkipsUnknownNames()
+        Dim folder As String = NewFolder()
+        Dim target As String = IO.Path.Combine(folder, "bul00017.rle")
+        File.WriteAllText(target, "a longer file left by an earlier copy")
+        Using form As New Form1
+            form.SaveToDisk("BUL00017O.RLE", target)
+            form.SaveToDisk("nothing.rle", IO.Path.Combine(folder, "nothing.rle"))
+        End Using
+        Assert.Equal("bul00017o.rle", File.ReadAllText(target))
+        Assert.False(File.Exists(IO.Path.Combine(folder, "nothing.rle")))
+    End Sub
+
+    <Fact>
+    Sub EachHelpPreviewWindowShowsItsPicture()
+        Using form As Form1 = Opened()
+            For Each item As ToolStripMenuItem In {form.CanonBulletModToolStripMenuItem, form.CartoonBAToolStripMenuItem,
+                                                   form.HeroIcon1ToolStripMenuItem, form.HeroIcon2ToolStripMenuItem,
+                                                   form.HeroIcon3ToolStripMenuItem, form.HeroIcon4ToolStripMenuItem,
+                                                   form.HeroIcon5ToolStripMenuItem, form.HeroIcon6ToolStripMenuItem,
+                                                   form.LeafIconToolStripMenuItem, form.RogerIconToolStripMenuItem}
+                item.PerformClick()
+                Using preview As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                    Assert.NotNull(preview.Controls.OfType(Of PictureBox)().Single().Image)
+                End Using
             Next
         End Using
     End Sub
