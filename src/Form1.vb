@@ -67,17 +67,17 @@ Public Class Form1
             Dim dtbase As String = "\DATAs"
             Dim rlebase As String = "\RLEs"
 
-            If Not System.IO.Directory.Exists(path & rlebase) Then
+            If path.Trim() <> "" AndAlso Not System.IO.Directory.Exists(path & rlebase) Then
                 System.IO.Directory.CreateDirectory(path & rlebase)
             End If
 
-            If Not System.IO.Directory.Exists(path & dtbase) Then
+            If path.Trim() <> "" AndAlso Not System.IO.Directory.Exists(path & dtbase) Then
                 System.IO.Directory.CreateDirectory(path & dtbase)
             End If
         Finally
             ' These run even after Cancel, so they create the tree under the current TextBox1
-            ' text. If that text is empty, each path starts with "\" and resolves to the root of
-            ' the current drive.
+            ' text. If that text is empty, nothing is created, as each path would start with "\"
+            ' and resolve to the root of the current drive.
             Dim inte As String = "\RLEs\Int"
             Dim mid As String = "\RLEs\Mid"
             Dim inf As String = "\DATAs\Info"
@@ -88,27 +88,27 @@ Public Class Form1
 
             ' CreateDirectory also creates missing parent folders, so "\RLEs\Int" brings "\RLEs"
             ' with it.
-            If Not System.IO.Directory.Exists(path & inte) Then
+            If path.Trim() <> "" AndAlso Not System.IO.Directory.Exists(path & inte) Then
                 System.IO.Directory.CreateDirectory(path & inte)
             End If
 
-            If Not System.IO.Directory.Exists(path & mid) Then
+            If path.Trim() <> "" AndAlso Not System.IO.Directory.Exists(path & mid) Then
                 System.IO.Directory.CreateDirectory(path & mid)
             End If
 
-            If Not System.IO.Directory.Exists(path & inf) Then
+            If path.Trim() <> "" AndAlso Not System.IO.Directory.Exists(path & inf) Then
                 System.IO.Directory.CreateDirectory(path & inf)
             End If
 
-            If Not System.IO.Directory.Exists(path & snd) Then
+            If path.Trim() <> "" AndAlso Not System.IO.Directory.Exists(path & snd) Then
                 System.IO.Directory.CreateDirectory(path & snd)
             End If
 
-            If Not System.IO.Directory.Exists(path & obj) Then
+            If path.Trim() <> "" AndAlso Not System.IO.Directory.Exists(path & obj) Then
                 System.IO.Directory.CreateDirectory(path & obj)
             End If
 
-            If Not System.IO.Directory.Exists(path & bul) Then
+            If path.Trim() <> "" AndAlso Not System.IO.Directory.Exists(path & bul) Then
                 System.IO.Directory.CreateDirectory(path & bul)
             End If
         End Try
@@ -154,6 +154,10 @@ Public Class Form1
         ' The folders are created again here because the player may type a path without ever using
         ' Browse.
         Dim path As String = TextBox1.Text
+        If path.Trim() = "" Then
+            MsgBox("Select your Redmoon folder.")
+            Exit Sub
+        End If
         If Not System.IO.Directory.Exists(path & rle) Then
             System.IO.Directory.CreateDirectory(path & rle)
         End If

@@ -120,6 +120,10 @@ Public Class Form1Tests
     Sub ApplyWritesModsForTickedBoxesAndOriginalsForTheRest()
         Dim folder As String = NewFolder()
         Dim form As Form1 = Opened()
+        ' With no folder named, Apply asks for one and writes nothing.
+        form.TextBox1.Text = ""
+        Assert.Equal("Select your Redmoon folder.", MessageOf(CloseModal(AddressOf form.Button2.PerformClick)))
+        Assert.False(form.IsDisposed)
         form.TextBox1.Text = folder
         form.CheckBox1.Checked = True
         form.CheckBox3.Checked = True
