@@ -119,10 +119,10 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Index 0 is the placeholder entry in both lists ("(Select Mode)" and "(Pick Hero Icon)").
-        ' The string is converted to Integer. Button2 matches neither placeholder, so leaving one
-        ' selected leaves Main.dll or int00072.rle untouched.
-        ComboBox1.SelectedIndex = "0"
-        ComboBox2.SelectedIndex = "0"
+        ' Button2 matches neither placeholder, so leaving one selected leaves Main.dll or
+        ' int00072.rle untouched.
+        ComboBox1.SelectedIndex = 0
+        ComboBox2.SelectedIndex = 0
         CheckBox1.Checked = My.Settings.Checkb
         CheckBox2.Checked = My.Settings.Checkb2
         CheckBox3.Checked = My.Settings.Checkb3
