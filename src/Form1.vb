@@ -11,14 +11,14 @@ Public Class Form1
         'variables
         Dim resource As System.IO.Stream
         Dim assembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
-        Dim resourcename2 As String
-        For Each resourcename2 In assembly.GetManifestResourceNames()
+        Dim manifestName As String
+        For Each manifestName In assembly.GetManifestResourceNames()
             ' This is a substring test, not an equality test. If a requested name is contained in
             ' a longer resource name, whichever of the two is listed first is copied. The
             ' mod/original pairs are kept apart by the "o" placed before the extension (for
             ' example "bul00017.rle" and "bul00017o.rle").
-            If resourcename2.ToLower().IndexOf(resourceName.ToLower()) <> -1 Then
-                resource = assembly.GetManifestResourceStream(resourcename2)
+            If manifestName.ToLower().IndexOf(resourceName.ToLower()) <> -1 Then
+                resource = assembly.GetManifestResourceStream(manifestName)
                 Using resource
                     ' GetManifestResourceStream can return Nothing. In that case Using is a no-op
                     ' and this check skips the write, but the loop still ends at Exit For.
